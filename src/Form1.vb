@@ -13,8 +13,7 @@ Public Class Form1
         If rdbCEP.Checked Then
             ' The text goes to Validar exactly as typed, with no trimming here, so any handling of
             ' spaces or separators is up to the Validar method.
-            Dim ok As Boolean = Validar.isValidCep(txtDados.Text)
-            If ok Then
+            If Validar.isValidCep(txtDados.Text) Then
                 ' Valid results use the Information icon and invalid ones the Error icon. The box
                 ' blocks until the user closes it.
                 MessageBox.Show("CEP valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -22,57 +21,49 @@ Public Class Form1
                 MessageBox.Show("CEP inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbCNPJ.Checked Then
-            Dim ok As Boolean = Validar.isValidCNPJ(txtDados.Text)
-            If ok Then
+            If Validar.isValidCNPJ(txtDados.Text) Then
                 MessageBox.Show("CNPJ valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("CNPJ inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbCPF.Checked Then
-            Dim ok As Boolean = Validar.ValidarCpf(txtDados.Text)
-            If ok Then
+            If Validar.ValidarCpf(txtDados.Text) Then
                 MessageBox.Show("CPF valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("CPF inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbData.Checked Then
-            Dim ok As Boolean = Validar.isValidDataDDMMYYYY(txtDados.Text)
-            If ok Then
+            If Validar.isValidDataDDMMYYYY(txtDados.Text) Then
                 MessageBox.Show("Data valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("Data inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbEmail.Checked Then
-            Dim ok As Boolean = Validar.IsValidEmail(txtDados.Text)
-            If ok Then
+            If Validar.IsValidEmail(txtDados.Text) Then
                 MessageBox.Show("Email valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("Email inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbFone.Checked Then
-            Dim ok As Boolean = Validar.isValidTelefone(txtDados.Text)
-            If ok Then
+            If Validar.isValidTelefone(txtDados.Text) Then
                 MessageBox.Show("Telefone valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("Telefone inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbIP.Checked Then
-            Dim ok As Boolean = Validar.IsValidIP(txtDados.Text)
-            If ok Then
+            If Validar.IsValidIP(txtDados.Text) Then
                 MessageBox.Show("IP valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("IP inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbURL.Checked Then
-            Dim ok As Boolean = Validar.isValidUrl(txtDados.Text)
-            If ok Then
+            If Validar.isValidUrl(txtDados.Text) Then
                 MessageBox.Show("URL valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("URL inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         ElseIf rdbSoNumeros.Checked Then
-            Dim ok As Boolean = Validar.isValidSoNumeros(txtDados.Text)
-            If ok Then
+            If Validar.isValidSoNumeros(txtDados.Text) Then
                 MessageBox.Show("dados valido...", "VÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("dados inválido...", "INVÁLIDO", MessageBoxButtons.OK, MessageBoxIcon.Error)
